@@ -16,8 +16,8 @@ Partial Public Class Form1
         End If
         charAudio = intAudio
         txtPlaying.Text = charAudio + " of 10"
-        ' The padding is always two zeros, so intAudio 3 gives "Audio003.wav" in strPath.
-        strFileName = strPath + "\Audio" + "00" + charAudio + ".wav"
+        ' The number is padded to three digits, so intAudio 3 gives "Audio003.wav" in strPath.
+        strFileName = strPath + "\Audio" + Format(intAudio, "000") + ".wav"
         Dim SoundClass2 As New Form1.SoundClass
         SoundClass2.PlaySoundFile(strFileName)
         txtAudioInput.Focus()

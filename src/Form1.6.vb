@@ -40,8 +40,9 @@ Partial Public Class Form1
         arrayCtr = 0
         missing = ""
         ' Only the first missing field is reported and focused, in the order email, age, gender,
-        ' dyslexic. A combo still showing the placeholder text "Select" counts as missing.
-        If txtEmail.Text = "" Then
+        ' dyslexic. A combo still showing the placeholder text "Select" counts as missing, as does
+        ' an email holding a character that a file name cannot, since it names the results file.
+        If txtEmail.Text = "" OrElse txtEmail.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
             missing = "Email Address"
             txtEmail.Focus()
         ElseIf cmbAge.Text = "Select" Then
@@ -168,9 +169,9 @@ Partial Public Class Form1
         ' TickCount, Ticks, then D or U.
         sw.WriteLine("Data Format = Key Pressed or Released, Time of event(TickCount), Time of Event(Ticks),  Direction of key event")
         arrayCtr = 0
-        ' The loop stops at the first slot whose key code is zero or at index 4999, whichever
-        ' comes first, so only the unbroken run of events from slot 0 is written.
-        Do While arrayCtr < 4999 And FreeFormTyping_Array(arrayCtr).KeyChar <> 0
+        ' The loop stops at the first slot whose key code is zero or after index 5000, the last
+        ' slot, whichever comes first, so only the unbroken run of events from slot 0 is written.
+        Do While arrayCtr <= 5000 AndAlso FreeFormTyping_Array(arrayCtr).KeyChar <> 0
             sw.WriteLine(FreeFormTyping_Array(arrayCtr).KeyChar & "," & FreeFormTyping_Array(arrayCtr).KeyTime & "," & _
                          FreeFormTyping_Array(arrayCtr).KeyTick & "," & _
                          FreeFormTyping_Array(arrayCtr).Direction)
@@ -182,7 +183,7 @@ Partial Public Class Form1
         sw.WriteLine("Copy Typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr < 4999 And CopyTyping_Array(arrayCtr).KeyChar <> 0
+        Do While arrayCtr <= 5000 AndAlso CopyTyping_Array(arrayCtr).KeyChar <> 0
             sw.WriteLine(CopyTyping_Array(arrayCtr).KeyChar & "," & CopyTyping_Array(arrayCtr).KeyTime & "," & _
                          CopyTyping_Array(arrayCtr).KeyTick & "," & CopyTyping_Array(arrayCtr).Direction)
 
@@ -194,7 +195,7 @@ Partial Public Class Form1
         sw.WriteLine("Audio typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr < 4999 And AudioTyping_Array(arrayCtr).KeyChar <> 0
+        Do While arrayCtr <= 5000 AndAlso AudioTyping_Array(arrayCtr).KeyChar <> 0
             sw.WriteLine(AudioTyping_Array(arrayCtr).KeyChar & "," & AudioTyping_Array(arrayCtr).KeyTime & "," & _
                          AudioTyping_Array(arrayCtr).KeyTick & "," & _
                          AudioTyping_Array(arrayCtr).Direction)
@@ -212,6 +213,7 @@ Partial Public Class Form1
     ' Event Handler for the FreeForm typing Key Down Event
     ' collect the keystroke information in the FreeFormTyping_Array
     Private Sub txtFFInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFFInput.KeyDown
+        If arrayCtr > 5000 Then Exit Sub
         ' KeyCode is the physical key, not the typed character, so "a" and "A" record the same
         ' code and Shift gets its own down and up rows.
         FreeFormTyping_Array(arrayCtr).KeyChar = e.KeyCode
@@ -223,8 +225,8 @@ Partial Public Class Form1
         FreeFormTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         FreeFormTyping_Array(arrayCtr).Direction = "D"
 
-        ' Each press and each release takes one slot. A held key that auto-repeats adds a further
-        ' D row per repeat before its single U row.
+        ' Each press and each release takes one slot, and events after the last slot are not
+        ' kept. A held key that auto-repeats adds a further D row per repeat before its single U row.
         arrayCtr = (arrayCtr + 1)
 
     End Sub
@@ -232,6 +234,7 @@ Partial Public Class Form1
     ' Event Handler for the FreeForm typing Key Up event 
     ' collect the keystroke information into the FreeFormTyping_Array
     Private Sub txtFFInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFFInput.KeyUp
+        If arrayCtr > 5000 Then Exit Sub
 
         FreeFormTyping_Array(arrayCtr).KeyChar = e.KeyCode
         FreeFormTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -245,6 +248,7 @@ Partial Public Class Form1
     ' Event Handler for the Copy typing Key Down Event
     ' collect the keystroke information in the CopyTyping_Array
     Private Sub txtCopyInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyDown
+        If arrayCtr > 5000 Then Exit Sub
 
         CopyTyping_Array(arrayCtr).KeyChar = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -258,6 +262,7 @@ Partial Public Class Form1
     ' Event Handler for the Copy typing Key Up event 
     ' collect the keystroke information into the CopyTyping_Array
     Private Sub txtCopyInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyUp
+        If arrayCtr > 5000 Then Exit Sub
 
         CopyTyping_Array(arrayCtr).KeyChar = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -271,6 +276,7 @@ Partial Public Class Form1
     ' Event Handler for the Audio typing Key Down Event
     ' collect the keystroke information in the AudioTyping_Array 
     Private Sub txtAudioInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAudioInput.KeyDown
+        If arrayCtr > 5000 Then Exit Sub
 
         ' Audio rows use the same layout. btnNextCopy zeroed arrayCtr, so this array starts at
         ' slot 0.
@@ -286,6 +292,7 @@ Partial Public Class Form1
     ' Event Handler for the Audio typing Key Up event 
     ' collect the keystroke information into the AudioTyping_Array
     Private Sub txtAudioInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAudioInput.KeyUp
+        If arrayCtr > 5000 Then Exit Sub
 
         AudioTyping_Array(arrayCtr).KeyChar = e.KeyCode
         AudioTyping_Array(arrayCtr).KeyTime = Environment.TickCount

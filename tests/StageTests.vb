@@ -58,13 +58,15 @@ Public Class StageTests
         Using f = OpenAt(3)
             Dim captions As New List(Of String)
             Using CloseDialogs(f, captions)
-                For Each missing In {"txtEmail", "cmbAge", "cmbGender", "cmbDyslexic"}
+                ' The email is asked for again when it holds a "/", which no file name can.
+                For Each missing In {"txtEmail", "txtEmail", "cmbAge", "cmbGender", "cmbDyslexic"}
                     Click(f, "btnNextDetails")
                     Assert.Equal({"Error"}, captions)
                     Assert.Equal(missing, f.ActiveControl.Name)
                     Assert.Equal({"grpDetails"}, Shown(f))
                     captions.Clear()
-                    Find(Of Control)(f, missing).Text = If(missing = "txtEmail", "someone@example.org", Find(Of ComboBox)(f, missing).Items(0).ToString())
+                    Dim box = Find(Of Control)(f, missing)
+                    box.Text = If(missing <> "txtEmail", Find(Of ComboBox)(f, missing).Items(0).ToString(), If(box.Text = "", "some/one@example.org", "someone@example.org"))
                 Next
                 Click(f, "btnNextDetails")
             End Using
@@ -98,6 +100,7 @@ Public Class StageTests
                 Click(f, "btnPhrase" & n)
                 Assert.Equal(n & " of 10", Find(Of TextBox)(f, "txtPlaying").Text)
                 Assert.Equal("Repeat " & n, Find(Of Button)(f, "btnPhrase" & n).Text)
+                Assert.EndsWith("\Audio" & n.ToString("000") & ".wav", Field(Of String)(f, "strFileName"))
                 Dim nextButton = Find(Of Button)(f, If(n < 10, "btnPhrase" & (n + 1), "btnNextAudio"))
                 Assert.True(nextButton.Visible And nextButton.Enabled)
             Next
@@ -113,12 +116,19 @@ Public Class StageTests
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
         Try
+            ' Each stage ends with 2501 presses of F, more than its 5001 slots hold: the file keeps
+            ' the first 5001 events of each.
+            Dim flood = Enumerable.Repeat(Keys.F, 2501).ToArray()
+            Dim kept = Function(typed As String()) typed.Concat(Enumerable.Repeat({"70,D", "70,U"}, 2501).SelectMany(Function(r) r)).Take(5001)
             Using f = OpenAt(4)
                 Press(f, "txtFFInput", Keys.A, Keys.B)
+                Press(f, "txtFFInput", flood)
                 Click(f, "btnNextFreeForm")
                 Press(f, "txtCopyInput", Keys.C)
+                Press(f, "txtCopyInput", flood)
                 Click(f, "btnNextCopy")
                 Press(f, "txtAudioInput", Keys.D, Keys.E)
+                Press(f, "txtAudioInput", flood)
                 For n = 1 To 10
                     Click(f, "btnPhrase" & n)
                 Next
@@ -138,8 +148,8 @@ Public Class StageTests
             Assert.StartsWith("Data Format = ", lines(9))
             ' The times are checked for form only; the key codes and directions in full.
             Dim rows = lines.Skip(10).Select(Function(l) Regex.Replace(l, "^(\d+),-?\d+,\d+,([DU])$", "$1,$2")).ToArray()
-            Assert.Equal({"65,D", "65,U", "66,D", "66,U", "Copy Typing Results", "67,D", "67,U",
-                          "Audio typing Results", "68,D", "68,U", "69,D", "69,U"}, rows)
+            Assert.Equal(kept({"65,D", "65,U", "66,D", "66,U"}).Concat({"Copy Typing Results"}).Concat(kept({"67,D", "67,U"})).
+                         Concat({"Audio typing Results"}).Concat(kept({"68,D", "68,U", "69,D", "69,U"})), rows)
         Finally
             Environment.CurrentDirectory = before
             Directory.Delete(folder, True)

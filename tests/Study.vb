@@ -52,9 +52,13 @@ Friend Module Study
         Return f
     End Function
 
+    Function Field(Of T)(f As Form1, name As String) As T
+        Return CType(GetType(Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
+    End Function
+
     ''' <summary>The key events that the form holds in one of its typing arrays, as "keycode,D".</summary>
     Function Recorded(f As Form1, arrayName As String) As String()
-        Dim rows = CType(GetType(Form1).GetField(arrayName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Form1.Keystroke())
+        Dim rows = Field(Of Form1.Keystroke())(f, arrayName)
         Return rows.TakeWhile(Function(r) r.KeyChar IsNot Nothing).Select(Function(r) r.KeyChar & "," & r.Direction).ToArray()
     End Function
 
