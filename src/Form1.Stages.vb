@@ -9,7 +9,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Moves from the welcome to the details form and shows the shared instruction boxes again,
-    ''' which btnContinue had hidden.
+    ''' which btnNextHCI had hidden.
     ''' </summary>
     Private Sub btnNextHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNextHome.Click
         grpHCI.Visible = False
@@ -305,7 +305,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each numbered button is a colour swatch. Clicking one copies its own text and back colours
-    ''' to the sample box, and btnContinue later applies the sample's colours everywhere.
+    ''' to the sample box, and btnNextHCI later applies the sample's colours everywhere.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         txtSample.ForeColor = Button1.ForeColor
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Cursor = Cursors.Hand
     End Sub
 
-    Private Sub btnNextHCE_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHCI.MouseLeave
+    Private Sub btnNextHCI_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHCI.MouseLeave
         Cursor = Cursors.Default
     End Sub
 
@@ -422,7 +422,7 @@ Partial Public Class Form1
         Cursor = Cursors.Hand
     End Sub
 
-    Private Sub btnNextFree_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextFreeForm.MouseLeave
+    Private Sub btnNextFreeForm_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextFreeForm.MouseLeave
         Cursor = Cursors.Default
     End Sub
 
@@ -496,11 +496,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles btnNextHCI. Copies the colours chosen on the sample to every text box and combo used
+    ''' Copies the colours chosen on the sample to every text box and combo used
     ''' in the later steps, so the choice must be made before this click. Separator boxes take only
     ''' the back colour.
     ''' </summary>
-    Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHCI.Click
+    Private Sub btnNextHCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHCI.Click
         txtInstr1.BackColor = txtSample.BackColor
         txtInstr2.BackColor = txtSample.BackColor
         txtSep1.BackColor = txtSample.BackColor
