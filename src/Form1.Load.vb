@@ -20,8 +20,8 @@ Partial Public Class Form1
         ' the form. Example: screen 1080 high, form 600 high, perCent 0.5 gives 1080 / 600 * 0.5 =
         ' 0.9, so a 40 px control becomes 36 px and the form becomes 540 px. "/" is floating-point
         ' division, so no integer truncation happens before the Decimal conversion.
-        HeightFactor = CDec(Screen.PrimaryScreen.Bounds.Height / Me.Height * (perCent))
-        WidthFactor = CDec(Screen.PrimaryScreen.Bounds.Width / Me.Width * (perCent))
+        HeightFactor = CDec(Screen.PrimaryScreen.Bounds.Height / Me.Height * perCent)
+        WidthFactor = CDec(Screen.PrimaryScreen.Bounds.Width / Me.Width * perCent)
 
         ' Assigning the Decimal product to an Integer property converts implicitly with banker's
         ' rounding. For example, 25 * 0.9 = 22.5 becomes 22. Each control is rounded separately,
@@ -381,8 +381,8 @@ Partial Public Class Form1
         ' of the scaling already applied. Bounds is the whole primary screen, including any
         ' taskbar area. On a multi-monitor setup the window is always sized for the primary
         ' screen.
-        Me.Width = CInt(CDec(Screen.PrimaryScreen.Bounds.Width) * perCent)
-        Me.Height = CInt(CDec(Screen.PrimaryScreen.Bounds.Height) * perCent)
+        Me.Width = CInt(Screen.PrimaryScreen.Bounds.Width * perCent)
+        Me.Height = CInt(Screen.PrimaryScreen.Bounds.Height * perCent)
         ' Centred on the primary screen. For example, a screen 1920 wide with a form 960 wide
         ' gives (1920 - 960) / 2 = 480. An odd remainder such as 480.5 rounds to even.
         Me.Left = CInt((Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2)

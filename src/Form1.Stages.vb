@@ -176,7 +176,7 @@ Partial Public Class Form1
                          FreeFormTyping_Array(arrayCtr).KeyTick & "," & _
                          FreeFormTyping_Array(arrayCtr).Direction)
 
-            arrayCtr = (arrayCtr + 1)
+            arrayCtr = arrayCtr + 1
         Loop
 
         'loop to write copy value 
@@ -187,7 +187,7 @@ Partial Public Class Form1
             sw.WriteLine(CopyTyping_Array(arrayCtr).KeyChar & "," & CopyTyping_Array(arrayCtr).KeyTime & "," & _
                          CopyTyping_Array(arrayCtr).KeyTick & "," & CopyTyping_Array(arrayCtr).Direction)
 
-            arrayCtr = (arrayCtr + 1)
+            arrayCtr = arrayCtr + 1
 
         Loop
 
@@ -200,7 +200,7 @@ Partial Public Class Form1
                          AudioTyping_Array(arrayCtr).KeyTick & "," & _
                          AudioTyping_Array(arrayCtr).Direction)
 
-            arrayCtr = (arrayCtr + 1)
+            arrayCtr = arrayCtr + 1
 
         Loop
 
@@ -227,7 +227,7 @@ Partial Public Class Form1
 
         ' Each press and each release takes one slot, and events after the last slot are not
         ' kept. A held key that auto-repeats adds a further D row per repeat before its single U row.
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class Form1
         FreeFormTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         FreeFormTyping_Array(arrayCtr).Direction = "U"
 
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class Form1
         CopyTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         CopyTyping_Array(arrayCtr).Direction = "D"
 
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
@@ -269,7 +269,7 @@ Partial Public Class Form1
         CopyTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         CopyTyping_Array(arrayCtr).Direction = "U"
 
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
@@ -285,7 +285,7 @@ Partial Public Class Form1
         AudioTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         AudioTyping_Array(arrayCtr).Direction = "D"
 
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
@@ -299,7 +299,7 @@ Partial Public Class Form1
         AudioTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         AudioTyping_Array(arrayCtr).Direction = "U"
 
-        arrayCtr = (arrayCtr + 1)
+        arrayCtr = arrayCtr + 1
 
     End Sub
 
