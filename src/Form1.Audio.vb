@@ -38,7 +38,7 @@ Partial Public Class Form1
     ''' Dim inside a Structure declares public fields.
     ''' </summary>
     Public Structure Keystroke
-        Dim KeyChar As String
+        Dim KeyCode As String
         Dim Separator1 As Char
         Dim KeyTime As Int32
         Dim separator2 As Char

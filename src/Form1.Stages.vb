@@ -171,8 +171,8 @@ Partial Public Class Form1
         arrayCtr = 0
         ' The loop stops at the first slot whose key code is zero or after index 5000, the last
         ' slot, whichever comes first, so only the unbroken run of events from slot 0 is written.
-        Do While arrayCtr <= 5000 AndAlso FreeFormTyping_Array(arrayCtr).KeyChar <> 0
-            sw.WriteLine(FreeFormTyping_Array(arrayCtr).KeyChar & "," & FreeFormTyping_Array(arrayCtr).KeyTime & "," & _
+        Do While arrayCtr <= 5000 AndAlso FreeFormTyping_Array(arrayCtr).KeyCode <> 0
+            sw.WriteLine(FreeFormTyping_Array(arrayCtr).KeyCode & "," & FreeFormTyping_Array(arrayCtr).KeyTime & "," & _
                          FreeFormTyping_Array(arrayCtr).KeyTick & "," & _
                          FreeFormTyping_Array(arrayCtr).Direction)
 
@@ -183,8 +183,8 @@ Partial Public Class Form1
         sw.WriteLine("Copy Typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr <= 5000 AndAlso CopyTyping_Array(arrayCtr).KeyChar <> 0
-            sw.WriteLine(CopyTyping_Array(arrayCtr).KeyChar & "," & CopyTyping_Array(arrayCtr).KeyTime & "," & _
+        Do While arrayCtr <= 5000 AndAlso CopyTyping_Array(arrayCtr).KeyCode <> 0
+            sw.WriteLine(CopyTyping_Array(arrayCtr).KeyCode & "," & CopyTyping_Array(arrayCtr).KeyTime & "," & _
                          CopyTyping_Array(arrayCtr).KeyTick & "," & CopyTyping_Array(arrayCtr).Direction)
 
             arrayCtr = arrayCtr + 1
@@ -195,8 +195,8 @@ Partial Public Class Form1
         sw.WriteLine("Audio typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr <= 5000 AndAlso AudioTyping_Array(arrayCtr).KeyChar <> 0
-            sw.WriteLine(AudioTyping_Array(arrayCtr).KeyChar & "," & AudioTyping_Array(arrayCtr).KeyTime & "," & _
+        Do While arrayCtr <= 5000 AndAlso AudioTyping_Array(arrayCtr).KeyCode <> 0
+            sw.WriteLine(AudioTyping_Array(arrayCtr).KeyCode & "," & AudioTyping_Array(arrayCtr).KeyTime & "," & _
                          AudioTyping_Array(arrayCtr).KeyTick & "," & _
                          AudioTyping_Array(arrayCtr).Direction)
 
@@ -216,7 +216,7 @@ Partial Public Class Form1
         If arrayCtr > 5000 Then Exit Sub
         ' KeyCode is the physical key, not the typed character, so "a" and "A" record the same
         ' code and Shift gets its own down and up rows.
-        FreeFormTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        FreeFormTyping_Array(arrayCtr).KeyCode = e.KeyCode
         ' TickCount is milliseconds since the system started and wraps to negative after about
         ' 24.9 days of uptime.
         FreeFormTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -236,7 +236,7 @@ Partial Public Class Form1
     Private Sub txtFFInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFFInput.KeyUp
         If arrayCtr > 5000 Then Exit Sub
 
-        FreeFormTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        FreeFormTyping_Array(arrayCtr).KeyCode = e.KeyCode
         FreeFormTyping_Array(arrayCtr).KeyTime = Environment.TickCount
         FreeFormTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         FreeFormTyping_Array(arrayCtr).Direction = "U"
@@ -250,7 +250,7 @@ Partial Public Class Form1
     Private Sub txtCopyInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyDown
         If arrayCtr > 5000 Then Exit Sub
 
-        CopyTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        CopyTyping_Array(arrayCtr).KeyCode = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
         CopyTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         CopyTyping_Array(arrayCtr).Direction = "D"
@@ -264,7 +264,7 @@ Partial Public Class Form1
     Private Sub txtCopyInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyUp
         If arrayCtr > 5000 Then Exit Sub
 
-        CopyTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        CopyTyping_Array(arrayCtr).KeyCode = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
         CopyTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         CopyTyping_Array(arrayCtr).Direction = "U"
@@ -280,7 +280,7 @@ Partial Public Class Form1
 
         ' Audio rows use the same layout. btnNextCopy zeroed arrayCtr, so this array starts at
         ' slot 0.
-        AudioTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        AudioTyping_Array(arrayCtr).KeyCode = e.KeyCode
         AudioTyping_Array(arrayCtr).KeyTime = Environment.TickCount
         AudioTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         AudioTyping_Array(arrayCtr).Direction = "D"
@@ -294,7 +294,7 @@ Partial Public Class Form1
     Private Sub txtAudioInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAudioInput.KeyUp
         If arrayCtr > 5000 Then Exit Sub
 
-        AudioTyping_Array(arrayCtr).KeyChar = e.KeyCode
+        AudioTyping_Array(arrayCtr).KeyCode = e.KeyCode
         AudioTyping_Array(arrayCtr).KeyTime = Environment.TickCount
         AudioTyping_Array(arrayCtr).KeyTick = Date.Now.Ticks
         AudioTyping_Array(arrayCtr).Direction = "U"

@@ -113,7 +113,7 @@ Partial Public Class Form1
     Dim Freq As Decimal        ' dyslexic character per second
     Dim rounding_factor As Integer = 1
     Dim intAudio As Integer = 0
-    Dim charAudio As String
+    Dim strAudio As String
     Dim strFileName As String
     ''' <summary>
     ''' Int16 tops out at 32767, well above the 5000 upper index of the keystroke arrays, so the

@@ -59,7 +59,7 @@ Friend Module Study
     ''' <summary>The key events that the form holds in one of its typing arrays, as "keycode,D".</summary>
     Function Recorded(f As Form1, arrayName As String) As String()
         Dim rows = Field(Of Form1.Keystroke())(f, arrayName)
-        Return rows.TakeWhile(Function(r) r.KeyChar IsNot Nothing).Select(Function(r) r.KeyChar & "," & r.Direction).ToArray()
+        Return rows.TakeWhile(Function(r) r.KeyCode IsNot Nothing).Select(Function(r) r.KeyCode & "," & r.Direction).ToArray()
     End Function
 
     ''' <summary>
