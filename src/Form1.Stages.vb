@@ -169,9 +169,9 @@ Partial Public Class Form1
         ' TickCount, Ticks, then D or U.
         sw.WriteLine("Data Format = Key Pressed or Released, Time of event(TickCount), Time of Event(Ticks),  Direction of key event")
         arrayCtr = 0
-        ' The loop stops at the first slot whose key code is zero or after index 5000, the last
-        ' slot, whichever comes first, so only the unbroken run of events from slot 0 is written.
-        Do While arrayCtr <= 5000 AndAlso FreeFormTyping_Array(arrayCtr).KeyCode <> 0
+        ' The loop stops at the first slot whose key code is zero or after the array's last slot,
+        ' whichever comes first, so only the unbroken run of events from slot 0 is written.
+        Do While arrayCtr <= UBound(FreeFormTyping_Array) AndAlso FreeFormTyping_Array(arrayCtr).KeyCode <> 0
             sw.WriteLine(FreeFormTyping_Array(arrayCtr).KeyCode & "," & FreeFormTyping_Array(arrayCtr).KeyTime & "," & _
                          FreeFormTyping_Array(arrayCtr).KeyTick & "," & _
                          FreeFormTyping_Array(arrayCtr).Direction)
@@ -183,7 +183,7 @@ Partial Public Class Form1
         sw.WriteLine("Copy Typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr <= 5000 AndAlso CopyTyping_Array(arrayCtr).KeyCode <> 0
+        Do While arrayCtr <= UBound(CopyTyping_Array) AndAlso CopyTyping_Array(arrayCtr).KeyCode <> 0
             sw.WriteLine(CopyTyping_Array(arrayCtr).KeyCode & "," & CopyTyping_Array(arrayCtr).KeyTime & "," & _
                          CopyTyping_Array(arrayCtr).KeyTick & "," & CopyTyping_Array(arrayCtr).Direction)
 
@@ -195,7 +195,7 @@ Partial Public Class Form1
         sw.WriteLine("Audio typing Results")
 
         arrayCtr = 0
-        Do While arrayCtr <= 5000 AndAlso AudioTyping_Array(arrayCtr).KeyCode <> 0
+        Do While arrayCtr <= UBound(AudioTyping_Array) AndAlso AudioTyping_Array(arrayCtr).KeyCode <> 0
             sw.WriteLine(AudioTyping_Array(arrayCtr).KeyCode & "," & AudioTyping_Array(arrayCtr).KeyTime & "," & _
                          AudioTyping_Array(arrayCtr).KeyTick & "," & _
                          AudioTyping_Array(arrayCtr).Direction)
@@ -213,7 +213,7 @@ Partial Public Class Form1
     ' Event Handler for the FreeForm typing Key Down Event
     ' collect the keystroke information in the FreeFormTyping_Array
     Private Sub txtFFInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFFInput.KeyDown
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(FreeFormTyping_Array) Then Exit Sub
         ' KeyCode is the physical key, not the typed character, so "a" and "A" record the same
         ' code and Shift gets its own down and up rows.
         FreeFormTyping_Array(arrayCtr).KeyCode = e.KeyCode
@@ -234,7 +234,7 @@ Partial Public Class Form1
     ' Event Handler for the FreeForm typing Key Up event 
     ' collect the keystroke information into the FreeFormTyping_Array
     Private Sub txtFFInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFFInput.KeyUp
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(FreeFormTyping_Array) Then Exit Sub
 
         FreeFormTyping_Array(arrayCtr).KeyCode = e.KeyCode
         FreeFormTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -248,7 +248,7 @@ Partial Public Class Form1
     ' Event Handler for the Copy typing Key Down Event
     ' collect the keystroke information in the CopyTyping_Array
     Private Sub txtCopyInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyDown
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(CopyTyping_Array) Then Exit Sub
 
         CopyTyping_Array(arrayCtr).KeyCode = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -262,7 +262,7 @@ Partial Public Class Form1
     ' Event Handler for the Copy typing Key Up event 
     ' collect the keystroke information into the CopyTyping_Array
     Private Sub txtCopyInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCopyInput.KeyUp
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(CopyTyping_Array) Then Exit Sub
 
         CopyTyping_Array(arrayCtr).KeyCode = e.KeyCode
         CopyTyping_Array(arrayCtr).KeyTime = Environment.TickCount
@@ -276,7 +276,7 @@ Partial Public Class Form1
     ' Event Handler for the Audio typing Key Down Event
     ' collect the keystroke information in the AudioTyping_Array 
     Private Sub txtAudioInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAudioInput.KeyDown
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(AudioTyping_Array) Then Exit Sub
 
         ' Audio rows use the same layout. btnNextCopy zeroed arrayCtr, so this array starts at
         ' slot 0.
@@ -292,7 +292,7 @@ Partial Public Class Form1
     ' Event Handler for the Audio typing Key Up event 
     ' collect the keystroke information into the AudioTyping_Array
     Private Sub txtAudioInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAudioInput.KeyUp
-        If arrayCtr > 5000 Then Exit Sub
+        If arrayCtr > UBound(AudioTyping_Array) Then Exit Sub
 
         AudioTyping_Array(arrayCtr).KeyCode = e.KeyCode
         AudioTyping_Array(arrayCtr).KeyTime = Environment.TickCount
